@@ -1,11 +1,14 @@
 Public Class PDmappingTests
 
     <Fact>
-    Public Sub RowCodeAndIndexRoundTrip()
+    Public Sub EachRowCarriesItsByteCountAsCode()
         Dim map As New ZALDETO.ucIOMI.clsPDmapping
         Assert.Equal(33, map.length)
-        Assert.Equal(New Byte() {5}, map.GetData(5))
-        Assert.Equal(5, map.GetIdx(map.GetData(5)))
+        For row As Integer = 0 To map.length - 1
+            Assert.Equal(row & " byte", map.GetText(row))
+            Assert.Equal(New Byte() {CByte(row)}, map.GetData(row))
+            Assert.Equal(row, map.GetIdx(map.GetData(row)))
+        Next
     End Sub
 
     <Fact>

@@ -139,6 +139,22 @@ Public Class PanelTests
     End Sub
 
     <Fact>
+    Public Sub ClearedValueCanBeCorrected()
+        Dim pool As New clsVariablePool
+        Dim result As iIOMI.eConfigError
+        Start(pool, Topology(0, 59), result, checkOnly:=True)
+        Write(pool, 1, 259, 1, {}, iIOMI.e_VariableState.NotOperational)
+        Dim panel As ZALDETO.ucIOMI = Start(pool, Topology(0, 59), result)
+        Assert.Equal(iIOMI.eConfigError.wrongConfValue, result)
+        Combo(panel, "cbPar259_1").SelectedIndex = 1
+        Dim content As iIOMI.clsVariableContent = Read(pool, 1, 259, 1)
+        Assert.Equal(New Byte() {1}, content.data)
+        Assert.Equal(iIOMI.e_VariableState.ReadOnly, content.state)
+        Start(pool, Topology(0, 59), result)
+        Assert.Equal(iIOMI.eConfigError.NoError, result)
+    End Sub
+
+    <Fact>
     Public Sub SwitchingMasterSelectsItsTopologyAndValues()
         Dim pool As New clsVariablePool
         Dim result As iIOMI.eConfigError
