@@ -265,7 +265,7 @@ Public Class ucIOMI
     Public Class clsPDmapping
         Public ReadOnly length As Integer = 0
         Private PDsizeDataLen As Integer = 1
-        Private PDsizeList(,) As Object = {{Convert.ToByte("0x00", 16), "0 byte", 0}, {Convert.ToByte("0x01", 16), "1 byte", 1}, {Convert.ToByte("0x02", 16), "2 byte", 2}, {Convert.ToByte("0x03", 16), "3 byte", 3}, {Convert.ToByte("0x04", 16), "4 byte", 2}, {Convert.ToByte("0x05", 16), "5 byte", 5}, {Convert.ToByte("0x06", 16), "6 byte", 6}, {Convert.ToByte("0x07", 16), "7 byte", 7}, {Convert.ToByte("0x08", 16), "8 byte", 8}, {Convert.ToByte("0x09", 16), "9 byte", 9}, {Convert.ToByte("0x0A", 16), "10 byte", 10}, {Convert.ToByte("0x0B", 16), "11 byte", 11}, {Convert.ToByte("0x0C", 16), "12 byte", 12}, {Convert.ToByte("0x0D", 16), "13 byte", 13}, {Convert.ToByte("0x0E", 16), "14 byte", 14}, {Convert.ToByte("0x0F", 16), "15 byte", 15}, {Convert.ToByte("0x10", 16), "16 byte", 16}, {Convert.ToByte("0x11", 16), "17 byte", 17}, {Convert.ToByte("0x12", 16), "18 byte", 18}, {Convert.ToByte("0x13", 16), "19 byte", 19}, {Convert.ToByte("0x14", 16), "20 byte", 20}, {Convert.ToByte("0x15", 16), "21 byte", 21}, {Convert.ToByte("0x16", 16), "22 byte", 22}, {Convert.ToByte("0x17", 16), "23 byte", 23}, {Convert.ToByte("0x18", 16), "24 byte", 24}, {Convert.ToByte("0x19", 16), "25 byte", 25}, {Convert.ToByte("0x1A", 16), "26 byte", 26}, {Convert.ToByte("0x1B", 16), "27 byte", 27}, {Convert.ToByte("0x1C", 16), "28 byte", 28}, {Convert.ToByte("0x1D", 16), "29 byte", 29}, {Convert.ToByte("0x1E", 16), "30 byte", 30}, {Convert.ToByte("0x1F", 16), "31 byte", 31}, {Convert.ToByte("0x20", 16), "32 byte", 32}}
+        Private PDsizeList(,) As Object = {{Convert.ToByte("0x00", 16), "0 byte", 0}, {Convert.ToByte("0x01", 16), "1 byte", 1}, {Convert.ToByte("0x02", 16), "2 byte", 2}, {Convert.ToByte("0x03", 16), "3 byte", 3}, {Convert.ToByte("0x04", 16), "4 byte", 4}, {Convert.ToByte("0x05", 16), "5 byte", 5}, {Convert.ToByte("0x06", 16), "6 byte", 6}, {Convert.ToByte("0x07", 16), "7 byte", 7}, {Convert.ToByte("0x08", 16), "8 byte", 8}, {Convert.ToByte("0x09", 16), "9 byte", 9}, {Convert.ToByte("0x0A", 16), "10 byte", 10}, {Convert.ToByte("0x0B", 16), "11 byte", 11}, {Convert.ToByte("0x0C", 16), "12 byte", 12}, {Convert.ToByte("0x0D", 16), "13 byte", 13}, {Convert.ToByte("0x0E", 16), "14 byte", 14}, {Convert.ToByte("0x0F", 16), "15 byte", 15}, {Convert.ToByte("0x10", 16), "16 byte", 16}, {Convert.ToByte("0x11", 16), "17 byte", 17}, {Convert.ToByte("0x12", 16), "18 byte", 18}, {Convert.ToByte("0x13", 16), "19 byte", 19}, {Convert.ToByte("0x14", 16), "20 byte", 20}, {Convert.ToByte("0x15", 16), "21 byte", 21}, {Convert.ToByte("0x16", 16), "22 byte", 22}, {Convert.ToByte("0x17", 16), "23 byte", 23}, {Convert.ToByte("0x18", 16), "24 byte", 24}, {Convert.ToByte("0x19", 16), "25 byte", 25}, {Convert.ToByte("0x1A", 16), "26 byte", 26}, {Convert.ToByte("0x1B", 16), "27 byte", 27}, {Convert.ToByte("0x1C", 16), "28 byte", 28}, {Convert.ToByte("0x1D", 16), "29 byte", 29}, {Convert.ToByte("0x1E", 16), "30 byte", 30}, {Convert.ToByte("0x1F", 16), "31 byte", 31}, {Convert.ToByte("0x20", 16), "32 byte", 32}}
 
         Public Sub New()
             ' Length on a two-dimensional array counts all elements, so dividing by the three
@@ -335,7 +335,7 @@ Public Class ucIOMI
             Dim value As UInt32
             ' Reads four bytes most significant first, e.g. {0x00, 0x00, 0x01, 0x02} gives 258,
             ' and advances offset by 4 for the caller.
-            value = ((((CType((daten(offset) << 8), UInt32) + daten(offset + 1)) << 8) _
+            value = (((((CType(daten(offset), UInt32) << 8) + daten(offset + 1)) << 8) _
                         + daten(offset + 2)) << 8) _
                         + daten(offset + 3)
             offset += CType(4, UInt16)
@@ -433,6 +433,7 @@ Public Class ucIOMI
     Private Sub selectModule()
         ' Das Module aus dem Configuration Element bestimen
         SelectedMaster = -1
+        SelectedPort = -1
         For i As Integer = 0 To vConfiguration.Topology.Length - 1
             If vConfiguration.Topology(i).selected Then
                 ' Bit &H4 of ModuleType marks a master entry. If the selected entry is a master it
@@ -561,8 +562,9 @@ Public Class ucIOMI
                             Else
                                 vData = _var.Value.Content(idxlist).data(0)
                             End If
-                            ' A value beyond the last combobox item is rejected as wrongConfValue.
-                            If CB.Items.Count <= vData Then
+                            ' A value beyond the last combobox item, or a mapping code not in the
+                            ' table (-1), is rejected as wrongConfValue.
+                            If vData < 0 OrElse CB.Items.Count <= vData Then
                                 error_code = iIOMI.eConfigError.wrongConfValue
                             Else
                                 ' All masters are checked, but only the one selected in lbModules
@@ -603,11 +605,12 @@ Public Class ucIOMI
         Dim vaktMaster As Integer = -1
         For i As Integer = 0 To vConfiguration.Topology.Length - 1
             If (vConfiguration.Topology(i).ModuleType And &H4) = &H4 Then
-                ' vaktMaster counts masters as they appear, so a master and every entry after it
-                ' up to the next master get the same count. Example: for [master, 4 ports, master,
-                ' 4 ports] and indexMaster 1, entries 5 to 9 are selected and 0 to 4 are not.
-                ' Entries before the first master are selected only when indexMaster is -1.
-                vaktMaster += 1
+                ' vaktMaster is the modules index of each master as it appears, so a master and every
+                ' entry after it up to the next master get the same index. Example: for [master,
+                ' 4 ports, master, 4 ports] and indexMaster 1, entries 5 to 9 are selected and 0 to 4
+                ' are not. A master of another type gets -1, as do the entries before the first
+                ' master, so they are selected only when indexMaster is -1.
+                vaktMaster = Array.FindIndex(modules, Function(m) AddressIsEqual(m.adr, vConfiguration.Topology(i).SMIAddress))
             End If
             ' einen Master an die Stelle mit dem Index indexMaster selektieren
             vConfiguration.Topology(i).selected = (indexMaster = vaktMaster)

@@ -2,7 +2,7 @@ Public Class PanelTests
 
     ''' <summary>
     ''' A topology as the host builds it: per master a master entry (node levels n.0.0.0) and its four
-    ''' port entries. The entry at index selectedEntry is selected.
+    ''' port entries. The entry at index selectedEntry is selected; -1 selects none.
     ''' </summary>
     Private Shared Function Topology(selectedEntry As Integer, ParamArray masterIds As UInteger()) As iIOMI.clsConfiguration
         Dim entries As New List(Of iIOMI.clsTopologyEntry)
@@ -18,7 +18,7 @@ Public Class PanelTests
                 entries.Add(entry)
             Next
         Next
-        entries(selectedEntry).selected = True
+        If selectedEntry >= 0 Then entries(selectedEntry).selected = True
         Return New iIOMI.clsConfiguration With {.Topology = entries.ToArray}
     End Function
 
@@ -97,6 +97,10 @@ Public Class PanelTests
         Assert.Equal(1, Combo(panel, "cbPar0").SelectedIndex)
         Assert.True(Combo(panel, "cbPar258_2").Enabled)
         Assert.False(Combo(panel, "cbPar263_1").Enabled)
+
+        ' With nothing selected the first master is shown, not the one of an earlier selected port.
+        panel.Activate(Topology(-1, 59, 60), iIOMI.eCommState.uninitialized, "en", False)
+        Assert.Equal(0, list.SelectedIndex)
     End Sub
 
     <Fact>
@@ -166,6 +170,13 @@ Public Class PanelTests
         CType(panel.Controls("lbModules"), ListBox).SelectedIndex = 1
         Assert.Equal({False, False, False, False, False, True, True, True, True, True}, configuration.Topology.Select(Function(e) e.selected).ToArray)
         Assert.Equal(1, Combo(panel, "cbPar260_3").SelectedIndex)
+
+        ' A master of another type ahead of the EX600 masters is not counted.
+        configuration = Topology(0, 99, 59, 60)
+        panel.Activate(configuration, iIOMI.eCommState.uninitialized, "en", False)
+        CType(panel.Controls("lbModules"), ListBox).SelectedIndex = 1
+        Assert.Equal(Enumerable.Range(10, 5), Enumerable.Range(0, 15).Where(Function(i) configuration.Topology(i).selected))
+        Assert.Equal(1, CType(panel.Controls("lbModules"), ListBox).SelectedIndex)
     End Sub
 
     <Fact>
