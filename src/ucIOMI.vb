@@ -158,13 +158,10 @@ Public Class ucIOMI
         ''' 3, 4} is subindex 3. A simple variable always uses 0.
         ''' </summary>
         Public Function SubIndex(item As Integer) As Byte
-            Dim _value As Byte = 0
             If myVar.complexDataType Then
-                _value = (myVar.itemList(item))
-            Else
-                _value = 0
+                Return myVar.itemList(item)
             End If
-            Return _value
+            Return 0
         End Function
 
 
@@ -288,13 +285,13 @@ Public Class ucIOMI
             _value = GetValue(idx)
             Select Case PDsizeDataLen
                 Case 1
-                    _data(0) = (_value And &HFF)
+                    _data(0) = _value And &HFF
                 Case 4
                     ' The four-byte form puts the most significant byte first, e.g. 0x00000102
                     ' gives {0x00, 0x00, 0x01, 0x02}.
                     setUINT32(GetData, 0, _value)
                 Case Else
-                    Throw (New ArgumentOutOfRangeException("PDsizeDataLen=" & PDsizeDataLen.ToString, "Error Process Data mapping"))
+                    Throw New ArgumentOutOfRangeException("PDsizeDataLen=" & PDsizeDataLen.ToString, "Error Process Data mapping")
             End Select
         End Function
         Private Function GetIdx(ByRef value As UInteger) As Integer
@@ -317,7 +314,7 @@ Public Class ucIOMI
                 Case 4
                     _value = getUINT32(data, 0)
                 Case Else
-                    Throw (New ArgumentOutOfRangeException("PDsizeDataLen=" & PDsizeDataLen.ToString, "Error Process Data mapping"))
+                    Throw New ArgumentOutOfRangeException("PDsizeDataLen=" & PDsizeDataLen.ToString, "Error Process Data mapping")
             End Select
             Return GetIdx(_value)
 
@@ -338,18 +335,18 @@ Public Class ucIOMI
             value = (((((CType(daten(offset), UInt32) << 8) + daten(offset + 1)) << 8) _
                         + daten(offset + 2)) << 8) _
                         + daten(offset + 3)
-            offset += CType(4, UInt16)
+            offset += 4
             Return value
         End Function
 
         Private Function setUINT32(daten() As Byte, offset As Integer, value As UInt32) As UInt16
             ' Writes the value most significant byte first and returns the offset just past the
             ' four bytes.
-            daten(offset) = (((value >> 24) And &HFF))
-            daten(offset + 1) = (((value >> 16) And &HFF))
-            daten(offset + 2) = (((value >> 8) And &HFF))
-            daten(offset + 3) = ((value And &HFF))
-            Return CType((offset + 4), UInt16)
+            daten(offset) = (value >> 24) And &HFF
+            daten(offset + 1) = (value >> 16) And &HFF
+            daten(offset + 2) = (value >> 8) And &HFF
+            daten(offset + 3) = value And &HFF
+            Return offset + 4
         End Function
 
     End Class
@@ -830,10 +827,8 @@ Public Class ucIOMI
             ' ActualizeGUI clears every selection, so CheckTopology must come after it to load the
             ' values from the pool.
             ActualizeGUI(True)
-            Dim Ergebnis As iIOMI.eConfigError
-            Ergebnis = CheckTopology()
+            result = CheckTopology()
             ActualizeProcessDataLength()
-            result = Ergebnis
         End If
         Return result
     End Function
